@@ -1,0 +1,8 @@
+Public Class Form3
+
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        Me.Hide()
+
+        Training_English.Show()
+    End Sub
+End Class
